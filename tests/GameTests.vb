@@ -27,8 +27,9 @@ Public Class GameTests
 
     Private Shared ReadOnly numberField As FieldInfo = GetType(FindTheNumber).GetField("number", BindingFlags.NonPublic Or BindingFlags.Instance)
 
-    Private Shared Sub Click(ByVal key As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(key, New Object() {EventArgs.Empty})
+    ' Raises a control's event as the user's click or focus does, e.g. Raise(key, "OnClick").
+    Private Shared Sub Raise(ByVal target As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
     End Sub
 
     ' Types a guess and presses Guess; returns the boxes that it opened.
@@ -55,10 +56,10 @@ Public Class GameTests
     Public Sub KeypadEntersItsDigitsAndClearKeyEmptiesTheEntry()
         Using game As New FindTheNumber
             For Each key As Control In New Control() {game.PictureBox1, game.PictureBox2, game.PictureBox3, game.PictureBox8, game.PictureBox7, game.PictureBox6, game.PictureBox5, game.PictureBox4, game.PictureBox10, game.PictureBox9}
-                Click(key)
+                Raise(key, "OnClick")
             Next
             Assert.Equal("1234567890", game.guesst.Text)
-            Click(game.PictureBox12)
+            Raise(game.PictureBox12, "OnClick")
             Assert.Equal("", game.guesst.Text)
         End Using
     End Sub
@@ -66,8 +67,8 @@ Public Class GameTests
     <Fact>
     Public Sub FocusOnTheGuessBoxClearsItAndEnablesTheInputPanel()
         Using game As New FindTheNumber
-            Click(game.PictureBox1)
-            GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game.guesst, New Object() {EventArgs.Empty})
+            Raise(game.PictureBox1, "OnClick")
+            Raise(game.guesst, "OnGotFocus")
             Assert.Equal("", game.guesst.Text)
             Assert.True(game.InputPanel1.Enabled)
             Guess(game, "12")
@@ -130,10 +131,9 @@ Public Class GameTests
             Dim number As Object = numberField.GetValue(game)
             Assert.Matches("^ [1-9][0-9]{4} $", number)
             Assert.Empty(Answer(AddressOf game.MenuItem1.PerformClick, ""))
-            Assert.Equal({"Level Error: Enter level between 3-6", "Level Error: Enter level between 3-6"}, Answer(Sub()
-                                                                                                                  game.MenuItem1.PerformClick()
-                                                                                                                  game.MenuItem1.PerformClick()
-                                                                                                              End Sub, "7", "abc"))
+            For Each reply As String In {"7", "abc"}
+                Assert.Equal({"Level Error: Enter level between 3-6"}, Answer(AddressOf game.MenuItem1.PerformClick, reply))
+            Next
             Assert.Same(number, numberField.GetValue(game))
             Assert.Equal({"Guess Error: Your guess was not 5 digits"}, Guess(game, "1234"))
         End Using
