@@ -42,12 +42,17 @@ Public Class GameTests
         Return String.Join("|", game.guessl.Text, game.rightl.Text, game.wrongl.Text, game.nonel.Text).Replace(vbLf, "/")
     End Function
 
+    ' What new_game leaves at level 4: empty columns and a fresh number (never " 0000 ").
+    Private Shared Sub AssertNewGameAtLevel4(ByVal game As FindTheNumber)
+        Assert.Equal("|||", Columns(game))
+        Assert.Matches("^ [1-9][0-9]{3} $", numberField.GetValue(game))
+    End Sub
+
     <Fact>
     Public Sub StartOpensTheFormWithAGameAtLevel4()
         Using game As New FindTheNumber
             Assert.Equal("Find The Number", game.Text)
-            Assert.Matches("^ [1-9][0-9]{3} $", numberField.GetValue(game))
-            Assert.Equal("|||", Columns(game))
+            AssertNewGameAtLevel4(game)
             Assert.Equal("Guess Here", game.guesst.Text)
         End Using
     End Sub
@@ -103,8 +108,7 @@ Public Class GameTests
             numberField.SetValue(game, " 0000 ")
             Guess(game, "1234")
             Assert.Equal({"Congratulations: You got it"}, Guess(game, "0000"))
-            Assert.Equal("|||", Columns(game))
-            Assert.Matches("^ [1-9][0-9]{3} $", numberField.GetValue(game))
+            AssertNewGameAtLevel4(game)
         End Using
     End Sub
 
@@ -120,7 +124,7 @@ Public Class GameTests
             Assert.Single(over)
             Assert.StartsWith("GameOver: Trial Over.", over(0))
             Assert.EndsWith("the number was  0000 ", over(0))
-            Assert.Equal("|||", Columns(game))
+            AssertNewGameAtLevel4(game)
         End Using
     End Sub
 
@@ -145,13 +149,11 @@ Public Class GameTests
             numberField.SetValue(game, " 0000 ")
             Guess(game, "1234")
             game.MenuItem2.PerformClick()
-            Assert.Equal("|||", Columns(game))
-            Assert.Matches("^ [1-9][0-9]{3} $", numberField.GetValue(game))
+            AssertNewGameAtLevel4(game)
             numberField.SetValue(game, " 0000 ")
             Guess(game, "1234")
             Assert.Equal({"Cheat: The Number Was  0000 "}, Answer(AddressOf game.MenuItem6.PerformClick))
-            Assert.Equal("|||", Columns(game))
-            Assert.Matches("^ [1-9][0-9]{3} $", numberField.GetValue(game))
+            AssertNewGameAtLevel4(game)
         End Using
     End Sub
 
