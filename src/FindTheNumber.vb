@@ -59,14 +59,7 @@ Public Class FindTheNumber
     End Sub
 
     Private Sub guessb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles guessb.Click
-        Dim c1 As Char
-        Dim i, k, wp As Integer
-        Dim guess As Short
-        guess = 0
-        k = 0
-        i = 0
-        c1 = Microsoft.VisualBasic.vbLf
-        guess = 0
+        Dim i, right_count, wrong_count, none_count As Integer
         InputPanel1.Enabled = False
 
         If check_guess(guesst.Text) = True Then
@@ -75,39 +68,39 @@ Public Class FindTheNumber
             ' The trailing space only pads the history line. The checks read indexes 0 to level -
             ' 1.
             gnumber = guesst.Text & " "
-            guessl.Text = guessl.Text & gnumber & c1
+            guessl.Text = guessl.Text & gnumber & vbLf
 
             For i = 0 To level - 1 ' check right place
                 ' Offset by one because number starts with the space from Str.
                 If gnumber.Chars(i).Equals(number.Chars(i + 1)) Then
-                    guess = guess + 1
+                    right_count = right_count + 1
                 End If
             Next i
             ' On a win the counts row is not added and the board resets at once.
-            If guess = level Then
+            If right_count = level Then
                 MsgBox("You got it", 0, "Congratulations")
                 new_game()
                 Exit Sub
             End If
 
-            rightl.Text = rightl.Text & CStr(guess) & c1
+            rightl.Text = rightl.Text & right_count & vbLf
 
             For i = 0 To level - 1 ' check right number but different place
                 ' Each guess digit found elsewhere in number counts once per occurrence, so a
                 ' repeated guess digit can be counted more than once.
                 If Not gnumber.Chars(i) = number.Chars(i + 1) And is_in(gnumber.Chars(i)) Then
-                    wp = wp + 1
+                    wrong_count = wrong_count + 1
                 End If
             Next i
-            wrongl.Text = wrongl.Text & wp & c1
+            wrongl.Text = wrongl.Text & wrong_count & vbLf
 
             For i = 0 To level - 1 ' none of the number exist in number
                 ' With the wrong-place count, this adds to level minus the right-place count.
                 If Not is_in(gnumber.Chars(i)) Then
-                    k = k + 1
+                    none_count = none_count + 1
                 End If
             Next i
-            nonel.Text = nonel.Text & k & c1
+            nonel.Text = nonel.Text & none_count & vbLf
 
         End If
 
