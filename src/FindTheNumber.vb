@@ -29,17 +29,17 @@ Public Class FindTheNumber
     End Sub
 
     Private Sub MenuItem1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        Dim a As String
-        a = InputBox("Enter level between 3-6", "level Selection", Str(level))
+        Dim reply As String
+        reply = InputBox("Enter level between 3-6", "level Selection", Str(level))
         ' An empty reply keeps the current level.
-        If a.Length = 0 Then Exit Sub
+        If reply.Length = 0 Then Exit Sub
         ' Val returns 0 for text that is not a number, so such input is rejected. A fraction such
         ' as 4.5 passes and is rounded when assigned.
-        If Val(a) < 3 Or Val(a) > 6 Then
+        If Val(reply) < 3 Or Val(reply) > 6 Then
             MsgBox("Enter level between 3-6", 0, "Level Error")
             Exit Sub
         Else
-            level = Val(a)
+            level = Val(reply)
             ' A new number is needed because its length depends on level.
             new_game()
         End If
@@ -130,7 +130,7 @@ Public Class FindTheNumber
         guess_count = 0
         System.Threading.Thread.Sleep(1)
         number = ""
-        Dim n As Random = New Random()
+        Dim generator As Random = New Random()
         guesst.Text = "Guess Here"
         guessl.Text = ""
         rightl.Text = ""
@@ -139,7 +139,7 @@ Public Class FindTheNumber
         ' Str puts a leading space before a positive number and a space is appended, so level 4
         ' stores " 1234 " with digit i at Chars(i + 1). The range is 1000 through 9998 for level
         ' 4, so the first digit is never 0.
-        number = Str(Int(n.Next(10 ^ (level - 1), 10 ^ (level) - 1))) & " "
+        number = Str(generator.Next(10 ^ (level - 1), 10 ^ (level) - 1)) & " "
     End Function
 
     Function check_guess(ByVal gnum As String) As Boolean
