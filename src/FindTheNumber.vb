@@ -36,7 +36,7 @@ Public Class FindTheNumber
         ' Val returns 0 for text that is not a number, so such input is rejected. A fraction such
         ' as 4.5 passes and is rounded when assigned.
         If Val(reply) < 3 Or Val(reply) > 6 Then
-            MsgBox("Enter level between 3-6", 0, "Level Error")
+            MsgBox("Enter level between 3-6", vbOKOnly, "Level Error")
             Exit Sub
         Else
             level = Val(reply)
@@ -78,7 +78,7 @@ Public Class FindTheNumber
             Next i
             ' On a win the counts row is not added and the board resets at once.
             If right_count = level Then
-                MsgBox("You got it", 0, "Congratulations")
+                MsgBox("You got it", vbOKOnly, "Congratulations")
                 new_game()
                 Exit Sub
             End If
@@ -164,16 +164,16 @@ Public Class FindTheNumber
 
     Private Sub MenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
         ' Shows the number with its padding spaces, then starts over.
-        MsgBox("The Number Was " & number, 0, "Cheat")
+        MsgBox("The Number Was " & number, vbOKOnly, "Cheat")
         new_game()
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
-        MsgBox("Written by Sam Example", 0, "About")
+        MsgBox("Written by Sam Example", vbOKOnly, "About")
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        MsgBox("PC pics a number and you try to find it" & Chr(10) & "right place number means number of number exist and on exact place" & Chr(10) & "wrong place number means number of number exist but not on exact place" & Chr(10) & "None number means number of number does not exist anyware", MsgBoxStyle.MsgBoxHelp, "Help")
+        MsgBox("PC pics a number and you try to find it" & vbLf & "right place number means number of number exist and on exact place" & vbLf & "wrong place number means number of number exist but not on exact place" & vbLf & "None number means number of number does not exist anyware", MsgBoxStyle.MsgBoxHelp, "Help")
     End Sub
 
     Private Sub Game_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Game.Click
